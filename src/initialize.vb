@@ -201,7 +201,7 @@ Partial Public Class Initialize
 
         If String.IsNullOrEmpty(_postresult) Then Return "" 'registration
         'se mi arriva una stringa base64_
-        If _postresult.Length Mod 4 = 0 AndAlso Text.RegularExpressions.Regex.IsMatch(_postresult, "^[a-zA-Z0-9\+/]*={0,3}$", Text.RegularExpressions.RegexOptions.None) Then
+        If _postresult.Length Mod 4 = 0 AndAlso System.Text.RegularExpressions.Regex.IsMatch(_postresult, "^[a-zA-Z0-9\+/]*={0,3}$", System.Text.RegularExpressions.RegexOptions.None) Then
 
             Try
 
@@ -251,7 +251,7 @@ Partial Public Class Initialize
         Return _s
     End Function
     Private Function safeb64(ByVal b64 As String) As String
-        Dim sb As New Text.StringBuilder(b64)
+        Dim sb As New System.Text.StringBuilder(b64)
         sb.Replace("+"c, "-"c)
         sb.Replace("/"c, "_"c)
         sb.Replace("="c, ","c)
@@ -439,8 +439,8 @@ Partial Public Class Initialize
         End Try
         Try
             ' SET PERMISSION
-            Dim _file_security As Security.AccessControl.FileSecurity = IO.File.GetAccessControl(_path_myProxy)
-            _file_security.AddAccessRule(New Security.AccessControl.FileSystemAccessRule("Everyone", Security.AccessControl.FileSystemRights.FullControl, Security.AccessControl.AccessControlType.Allow))
+            Dim _file_security As System.Security.AccessControl.FileSecurity = IO.File.GetAccessControl(_path_myProxy)
+            _file_security.AddAccessRule(New System.Security.AccessControl.FileSystemAccessRule("Everyone", System.Security.AccessControl.FileSystemRights.FullControl, System.Security.AccessControl.AccessControlType.Allow))
             IO.File.SetAccessControl(_path_myProxy, _file_security)
         Catch ex As Exception
             LogEX(ex, "SAVEPROXY_PERMISSION")
@@ -555,7 +555,7 @@ Partial Public Class Initialize
         Add(_SEARCHPAGES, _dt)
 
         Dim _definedcol As Color
-        For Each SP As Configuration.SettingsProperty In My.Settings.Properties
+        For Each SP As System.Configuration.SettingsProperty In My.Settings.Properties
             Dim _color As String = SP.DefaultValue
             If _color.Contains(",") Then
                 'metto il colore
