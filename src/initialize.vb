@@ -235,10 +235,9 @@ Partial Public Class Initialize
         myWriter.Close()
 
         Dim responseString As String = Nothing
-        Dim dataStream As New IO.StreamReader(_httprequest.GetResponse.GetResponseStream)
-        responseString = dataStream.ReadToEnd()
-        dataStream.Close()
-        _httprequest.GetResponse.Close()
+        Using _response As WebResponse = _httprequest.GetResponse, dataStream As New IO.StreamReader(_response.GetResponseStream)
+            responseString = dataStream.ReadToEnd()
+        End Using
 
         Return responseString
     End Function
@@ -266,10 +265,9 @@ Partial Public Class Initialize
         _httprequest.Proxy = InitProxy(_url)
 
         Dim responseString As String = Nothing
-        Dim dataStream As New IO.StreamReader(_httprequest.GetResponse.GetResponseStream)
-        responseString = dataStream.ReadToEnd()
-        dataStream.Close()
-        _httprequest.GetResponse.Close()
+        Using _response As WebResponse = _httprequest.GetResponse, dataStream As New IO.StreamReader(_response.GetResponseStream)
+            responseString = dataStream.ReadToEnd()
+        End Using
 
         Return responseString
     End Function
